@@ -25,6 +25,13 @@ Partial Public Class Form1
     ''' Whatever they hold when Reset is clicked is what the user gets back.
     ''' </summary>
     Dim a, a2, b, b2, c, c2, d, d2 As String
+    Dim i, i2, f, f2, g, g2, h, h2 As String
+    Dim xla, xlb, xlc, xld, yla, ylb, ylc, yld As String
+
+    ''' <summary>
+    ''' The BIN opened by File > Open, which Save writes back into.
+    ''' </summary>
+    Dim Pfad As String
 
 #End Region
 
@@ -71,7 +78,7 @@ Partial Public Class Form1
     ''' current directory. A missing file or malformed XML raises an exception out of this method.
     ''' Fields assigned before the failing node keep their values, and the rest stay Nothing.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim datei As New System.Xml.XmlDocument
         Dim reader As New System.Xml.XmlTextReader(Application.StartupPath & "\Positions.xml")
