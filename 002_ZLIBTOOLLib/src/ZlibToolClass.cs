@@ -42,6 +42,12 @@ namespace ZLIBTOOLLib
 		[global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		[global::System.Runtime.InteropServices.PreserveSigAttribute()]
 		public virtual extern void AboutBox();
+
+		/// <summary>
+		/// The control's Progress event, joined by the runtime through _DZlibToolEvents_Event.
+		/// </summary>
+		[method: global::System.Runtime.CompilerServices.MethodImplAttribute(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
+		public virtual extern event _DZlibToolEvents_ProgressEventHandler Progress;
 	 }
 
 }
