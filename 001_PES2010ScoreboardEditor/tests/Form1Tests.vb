@@ -234,24 +234,18 @@ Public Class Form1Tests
         Assert.Equal(credits, MessageOf(Sub() Menu(form, "AboutToolStripMenuItem").PerformClick()))
     End Sub
 
-    ''' <summary>
-    ''' Exit ends the whole Windows Forms application, so the program runs in a domain of its own,
-    ''' leaving the other tests' application alone.
-    ''' </summary>
     <Fact>
     Sub ExitEndsTheProgram()
-        Dim domain = AppDomain.CreateDomain("program", Nothing, AppDomain.CurrentDomain.SetupInformation)
-        Dim program As New Threading.Thread(Sub() domain.DoCallBack(AddressOf RunAndExit)) With {.IsBackground = True}
+        form.Dispose()
+        Dim program As New Threading.Thread(
+            Sub()
+                Dim main As New Form1()
+                AddHandler main.Shown, Sub() Menu(main, "ExitToolStripMenuItem").PerformClick()
+                Application.Run(main)
+            End Sub) With {.IsBackground = True}
         program.Start()
 
         Assert.True(program.Join(20000))
-        AppDomain.Unload(domain)
-    End Sub
-
-    Shared Sub RunAndExit()
-        Dim main As New Form1()
-        AddHandler main.Shown, Sub() Menu(main, "ExitToolStripMenuItem").PerformClick()
-        Application.Run(main)
     End Sub
 
 End Class
