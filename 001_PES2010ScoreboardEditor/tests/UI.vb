@@ -13,11 +13,12 @@ Module UI
 
     Function Menu(form As Form, name As String) As ToolStripMenuItem
         Dim items = Find(Of MenuStrip)(form, "MenuStrip1").Items.OfType(Of ToolStripMenuItem)().ToList()
-        For n = 0 To Integer.MaxValue
-            If items(n).Name = name Then Return items(n)
+        Dim n = 0
+        While items(n).Name <> name
             items.AddRange(items(n).DropDownItems.OfType(Of ToolStripMenuItem)())
-        Next
-        Return Nothing
+            n += 1
+        End While
+        Return items(n)
     End Function
 
     ''' <summary>Runs click and hands the modal form it opens to answer.</summary>
