@@ -21,7 +21,7 @@ Partial Public Class Form1
             SaveToolStripMenuItem.Enabled = True
             ' A file shorter than an offset plus 2 bytes makes ReadUInt16 throw
             ' EndOfStreamException before any later field is shown.
-            Dim IO As New BinaryReader(ofd.OpenFile, System.Text.Encoding.Default)
+            Using IO As New BinaryReader(ofd.OpenFile, System.Text.Encoding.Default)
             ' Each corner point's second coordinate sits 2 bytes after the first, so the two are
             ' adjacent UInt16 fields.
             IO.BaseStream.Position = OPointA
@@ -334,6 +334,7 @@ Partial Public Class Form1
 
             ' Closing the BinaryReader also closes the stream from ofd.OpenFile.
             IO.Close()
+            End Using
 
             ' The preview button and Edit menu are enabled only after every field has been read.
             Button1.Enabled = True

@@ -81,7 +81,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim datei As New System.Xml.XmlDocument
-        Dim reader As New System.Xml.XmlTextReader(Application.StartupPath & "\Positions.xml")
+        Using reader As New System.Xml.XmlTextReader(Application.StartupPath & "\Positions.xml")
 
         ' Whitespace-only nodes are dropped, so indentation in the file produces no extra nodes
         ' for the loop to step over.
@@ -252,10 +252,11 @@ Partial Public Class Form1
                 End If
             Loop
 
-            ' Closing releases the file handle. It runs only when the loop ends without an
-            ' exception.
+            ' Closing releases the file handle. If the loop throws, End Using releases it
+            ' instead.
             .Close()
         End With
+        End Using
 
 
     End Sub

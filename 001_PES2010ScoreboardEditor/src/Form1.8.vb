@@ -21,7 +21,7 @@ Partial Public Class Form1
             .OverwritePrompt = False
             .Title = "Select the bin file to import"
             dlg.FileName = Pfad
-            Dim savebin As New System.IO.BinaryWriter(File.Open(Pfad, FileMode.Open))
+            Using savebin As New System.IO.BinaryWriter(File.Open(Pfad, FileMode.Open))
             Dim FPointAX As UShort
             Dim FPointAY As UShort
             Dim FPointBX As UShort
@@ -532,6 +532,7 @@ Partial Public Class Form1
 
 
             savebin.Close()
+            End Using
             MessageBox.Show("Save succesfull! " + vbNewLine + Pfad, "PES2010 ScoreboardEditor by zenlelix", MessageBoxButtons.OK)
         End With
     End Sub

@@ -134,6 +134,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub SaveThatFailsOnAClearedPointLeavesTheBinFree()
+        OpenBin()
+        OpenPicture()
+        Click("StartUV")
+
+        Assert.Throws(Of InvalidCastException)(Sub() Menu(form, "SaveToolStripMenuItem").PerformClick())
+
+        File.Open(bin, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+    End Sub
+
+    <Fact>
     Sub OpenPictureShowsItAndEnablesThePicking()
         OpenBin()
 
