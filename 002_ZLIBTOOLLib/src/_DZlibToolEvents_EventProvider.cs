@@ -23,15 +23,9 @@ namespace ZLIBTOOLLib
 		/// </summary>
 		private void Init()
 		{
-			System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = null;
-			Guid eventsGuid = new Guid(new byte[] { 
-							162,33,129,232,169,159,207,17,157,159,
-							0,170,0,58,58,163});
+			Guid eventsGuid = typeof(_DZlibToolEvents).GUID;
 
-			m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out tmp);
-
-			m_ConnectionPoint =
-				(System.Runtime.InteropServices.ComTypes.IConnectionPoint)tmp;
+			m_ConnectionPointContainer.FindConnectionPoint(ref eventsGuid, out m_ConnectionPoint);
 
 			m_aEventSinkHelpers = new System.Collections.ArrayList();
 		}
@@ -51,9 +45,7 @@ namespace ZLIBTOOLLib
 					// Each handler gets its own sink and cookie, so unadvising one leaves the
 					// others connected.
 					_DZlibToolEvents_SinkHelper eventSink = new _DZlibToolEvents_SinkHelper();
-					int cookie = 0;
-					m_ConnectionPoint.Advise(eventSink, out cookie);
-					eventSink.m_dwCookie = cookie;
+					m_ConnectionPoint.Advise(eventSink, out eventSink.m_dwCookie);
 					eventSink.m_ProgressDelegate =
 						value;
 					m_aEventSinkHelpers.Add(eventSink);
