@@ -10,8 +10,8 @@ namespace ZLIBTOOLLib
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComImportAttribute()]
 	[global::System.Runtime.InteropServices.GuidAttribute("E88121A3-9FA9-11CF-9D9F-00AA003A3AA3")]
-	[global::System.Runtime.InteropServices.TypeLibTypeAttribute((short)34)]
-	[global::System.Runtime.InteropServices.ClassInterfaceAttribute((short)0)]
+	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl)]
+	[global::System.Runtime.InteropServices.ClassInterfaceAttribute(ClassInterfaceType.None)]
 	[global::System.Runtime.InteropServices.ComSourceInterfacesAttribute("ZLIBTOOLLib._DZlibToolEvents\0\0")]
 	public class ZlibToolClass : _DZlibTool, ZlibTool, ZLIBTOOLLib._DZlibToolEvents_Event
 	{

@@ -10,8 +10,8 @@ namespace ZLIBTOOLLib
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComImportAttribute()]
 	[global::System.Runtime.InteropServices.GuidAttribute("E88121A1-9FA9-11CF-9D9F-00AA003A3AA3")]
-	[global::System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
-	[global::System.Runtime.InteropServices.InterfaceTypeAttribute((short)2)]
+	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
+	[global::System.Runtime.InteropServices.InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
 	public interface _DZlibTool
 	{
 		/// <summary>

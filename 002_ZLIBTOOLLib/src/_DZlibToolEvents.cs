@@ -6,7 +6,7 @@ namespace ZLIBTOOLLib
 {
 	[global::System.Runtime.InteropServices.ComImportAttribute()]
 	[global::System.Runtime.InteropServices.GuidAttribute("E88121A2-9FA9-11CF-9D9F-00AA003A3AA3")]
-	[global::System.Runtime.InteropServices.InterfaceTypeAttribute((short)2)]
+	[global::System.Runtime.InteropServices.InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
 	public interface _DZlibToolEvents
 	{
 		/// <summary>

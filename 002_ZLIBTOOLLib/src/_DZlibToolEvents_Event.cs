@@ -7,7 +7,7 @@ namespace ZLIBTOOLLib
 	/// interface and the provider that the runtime creates over the control to connect to it.
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComEventInterfaceAttribute(typeof(_DZlibToolEvents), typeof(_DZlibToolEvents_EventProvider))]
-	[global::System.Runtime.InteropServices.TypeLibTypeAttribute((short)16)]
+	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
 	[global::System.Runtime.InteropServices.ComVisible(false)]
 	public interface _DZlibToolEvents_Event
 	{
