@@ -19,11 +19,11 @@ namespace ZLIBTOOLLib
 		/// </summary>
 		public int m_dwCookie;
 
-		public void Progress(short a)
+		public void Progress(short percent_complete)
 		{
 			if (m_ProgressDelegate != null)
 			{
-				m_ProgressDelegate(a);
+				m_ProgressDelegate(percent_complete);
 				return;
 			}
 		}
