@@ -648,15 +648,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        Dim RRR As String
-        Dim readeeCCC As StreamReader
+        Dim credits As String
+        Dim reader As StreamReader
 
-        readeeCCC = New StreamReader(Application.StartupPath & "\Credits.txt")
+        reader = New StreamReader(Application.StartupPath & "\Credits.txt")
 
-        RRR = readeeCCC.ReadToEnd
-        readeeCCC.Close()
+        credits = reader.ReadToEnd
+        reader.Close()
 
-        MessageBox.Show(RRR, "PES2010 ScoreboardEditor Credits", MessageBoxButtons.OK)
+        MessageBox.Show(credits, "PES2010 ScoreboardEditor Credits", MessageBoxButtons.OK)
     End Sub
 
     Private Sub ModdingWayToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModdingWayToolStripMenuItem.Click
