@@ -80,7 +80,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim datei As New System.Xml.XmlDocument
         Using reader As New System.Xml.XmlTextReader(Application.StartupPath & "\Positions.xml")
 
         ' Whitespace-only nodes are dropped, so indentation in the file produces no extra nodes
