@@ -128,67 +128,67 @@ Partial Public Class Form1
             Dim SYMET As UShort
             Dim SXLoss As UShort
             Dim SYLoss As UShort
-            PXPointA = CDbl(PointA.Text) * CDbl(8)
+            PXPointA = CDbl(PointA.Text) * 8
             savebin.BaseStream.Position = OPointA
             FPointAX = PXPointA
             savebin.Write(FPointAX)
-            PYPointA = CDbl(PointA2.Text) * CDbl(8)
+            PYPointA = CDbl(PointA2.Text) * 8
             savebin.BaseStream.Position = OPointA + 2
             FPointAY = PYPointA
             savebin.Write(FPointAY)
-            PXPointB = CDbl(PointB.Text) * CDbl(8)
+            PXPointB = CDbl(PointB.Text) * 8
             savebin.BaseStream.Position = OPointB
             FPointBX = PXPointB
             savebin.Write(FPointBX)
-            PYPointB = CDbl(PointB2.Text) * CDbl(8)
+            PYPointB = CDbl(PointB2.Text) * 8
             savebin.BaseStream.Position = OPointB + 2
             FPointBY = PYPointB
             savebin.Write(FPointBY)
-            PXPointC = CDbl(PointC.Text) * CDbl(8)
+            PXPointC = CDbl(PointC.Text) * 8
             savebin.BaseStream.Position = OPointC
             FPointCX = PXPointC
             savebin.Write(FPointCX)
-            PYPointC = CDbl(PointC2.Text) * CDbl(8)
+            PYPointC = CDbl(PointC2.Text) * 8
             savebin.BaseStream.Position = OPointC + 2
             FPointCY = PYPointC
             savebin.Write(FPointCY)
-            PXPointD = CDbl(PointD.Text) * CDbl(8)
+            PXPointD = CDbl(PointD.Text) * 8
             savebin.BaseStream.Position = OPointD
             FPointDX = PXPointD
             savebin.Write(FPointDX)
-            PYPointD = CDbl(PointD2.Text) * CDbl(8)
+            PYPointD = CDbl(PointD2.Text) * 8
             savebin.BaseStream.Position = OPointD + 2
             FPointDY = PYPointD
             savebin.Write(FPointDY)
-            PXTVA = CDbl(PointATV.Text) * CDbl(8)
+            PXTVA = CDbl(PointATV.Text) * 8
             savebin.BaseStream.Position = OPointATV
             FXSizeA = PXTVA
             savebin.Write(FXSizeA)
-            PYTVA = CDbl(PointATV2.Text) * CDbl(8)
+            PYTVA = CDbl(PointATV2.Text) * 8
             savebin.BaseStream.Position = OPointATV + 2
             FYSizeA = PYTVA
             savebin.Write(FYSizeA)
-            PXTVB = CDbl(PointBTV.Text) * CDbl(8)
+            PXTVB = CDbl(PointBTV.Text) * 8
             savebin.BaseStream.Position = OPointBTV
             FXSizeB = PXTVB
             savebin.Write(FXSizeB)
-            PYTVB = CDbl(PointBTV2.Text) * CDbl(8)
+            PYTVB = CDbl(PointBTV2.Text) * 8
             savebin.BaseStream.Position = OPointBTV + 2
             FYSizeB = PYTVB
             savebin.Write(FYSizeB)
-            PXTVC = CDbl(PointCTV.Text) * CDbl(8)
+            PXTVC = CDbl(PointCTV.Text) * 8
             savebin.BaseStream.Position = OPointCTV
             FXSizeC = PXTVC
             savebin.Write(FXSizeC)
-            PYTVC = CDbl(PointCTV2.Text) * CDbl(8)
+            PYTVC = CDbl(PointCTV2.Text) * 8
             savebin.BaseStream.Position = OPointCTV + 2
             FYSizeC = PYTVC
             savebin.Write(FYSizeC)
-            PXTVD = CDbl(PointDTV.Text) * CDbl(8)
+            PXTVD = CDbl(PointDTV.Text) * 8
             savebin.BaseStream.Position = OPointDTV
             FXSizeD = PXTVD
             savebin.Write(FXSizeD)
-            PYTVD = CDbl(PointDTV2.Text) * CDbl(8)
+            PYTVD = CDbl(PointDTV2.Text) * 8
             savebin.BaseStream.Position = OPointDTV + 2
             FYSizeD = PYTVD
             savebin.Write(FYSizeD)
@@ -376,41 +376,41 @@ Partial Public Class Form1
 
             'Logos replacement
 
-            PLXA = CDbl(XLPointA.Text) * CDbl(8)
+            PLXA = CDbl(XLPointA.Text) * 8
             savebin.BaseStream.Position = OXLPointA
             FXLA = PLXA
             savebin.Write(FXLA)
 
-            PLYA = CDbl(YLPointA.Text) * CDbl(8)
+            PLYA = CDbl(YLPointA.Text) * 8
             savebin.BaseStream.Position = OYLPointA
             FYLA = PLYA
             savebin.Write(FYLA)
 
-            PLXB = CDbl(XLPointB.Text) * CDbl(8)
+            PLXB = CDbl(XLPointB.Text) * 8
             savebin.BaseStream.Position = OXLPointB
             FXLB = PLXB
             savebin.Write(FXLB)
 
-            PLYB = CDbl(YLPointB.Text) * CDbl(8)
+            PLYB = CDbl(YLPointB.Text) * 8
             savebin.BaseStream.Position = OYLPointB
             FYLB = PLYB
             savebin.Write(FYLB)
 
-            PLXC = CDbl(XLPointC.Text) * CDbl(8)
+            PLXC = CDbl(XLPointC.Text) * 8
             savebin.BaseStream.Position = OXLPointC
             FXLC = PLXC
             savebin.Write(FXLC)
 
-            PLYC = CDbl(YLPointC.Text) * CDbl(8)
+            PLYC = CDbl(YLPointC.Text) * 8
             savebin.BaseStream.Position = OYLPointC
             FYLC = PLYC
             savebin.Write(FYLC)
 
-            PLXD = CDbl(XLPointD.Text) * CDbl(8)
+            PLXD = CDbl(XLPointD.Text) * 8
             savebin.BaseStream.Position = OXLPointD
             FXLD = PLXD
             savebin.Write(FXLD)
-            PLYD = CDbl(YLPointD.Text) * CDbl(8)
+            PLYD = CDbl(YLPointD.Text) * 8
             savebin.BaseStream.Position = OYLPointD
             FYLD = PLYD
             savebin.Write(FYLD)
