@@ -25,89 +25,73 @@ Partial Public Class Form1
             ' Each corner point's second coordinate sits 2 bytes after the first, so the two are
             ' adjacent UInt16 fields.
             IO.BaseStream.Position = OPointA
-            a = CStr(IO.ReadUInt16)
             ' Corner values are shown as the raw value divided by 8, so raw 1204 shows as 150.5
             ' and the largest raw value shows as 8191.875.
-            a = CStr(CDbl(a) / 8)
+            a = CStr(IO.ReadUInt16 / 8)
             PointA.Text = a
 
             IO.BaseStream.Position = OPointA + 2
-            a2 = CStr(IO.ReadUInt16)
-            a2 = CStr(CDbl(a2) / 8)
+            a2 = CStr(IO.ReadUInt16 / 8)
             PointA2.Text = a2
 
             IO.BaseStream.Position = OPointB
-            b = CStr(IO.ReadUInt16)
-            b = CStr(CDbl(b) / 8)
+            b = CStr(IO.ReadUInt16 / 8)
             PointB.Text = b
 
             IO.BaseStream.Position = OPointB + 2
-            b2 = CStr(IO.ReadUInt16)
-            b2 = CStr(CDbl(b2) / 8)
+            b2 = CStr(IO.ReadUInt16 / 8)
             PointB2.Text = b2
 
             IO.BaseStream.Position = OPointC
-            c = CStr(IO.ReadUInt16)
-            c = CStr(CDbl(c) / 8)
+            c = CStr(IO.ReadUInt16 / 8)
             PointC.Text = c
 
             IO.BaseStream.Position = OPointC + 2
-            c2 = CStr(IO.ReadUInt16)
-            c2 = CStr(CDbl(c2) / 8)
+            c2 = CStr(IO.ReadUInt16 / 8)
             PointC2.Text = c2
 
 
             IO.BaseStream.Position = OPointD
-            d = CStr(IO.ReadUInt16)
-            d = CStr(CDbl(d) / 8)
+            d = CStr(IO.ReadUInt16 / 8)
             PointD.Text = d
 
             IO.BaseStream.Position = OPointD + 2
-            d2 = CStr(IO.ReadUInt16)
-            d2 = CStr(CDbl(d2) / 8)
+            d2 = CStr(IO.ReadUInt16 / 8)
             PointD2.Text = d2
 
             ' The TV points use the same adjacent pair layout and divide by 8.
             IO.BaseStream.Position = OPointATV
-            i = CStr(IO.ReadUInt16)
-            i = CStr(CDbl(i) / 8)
+            i = CStr(IO.ReadUInt16 / 8)
             PointATV.Text = i
 
             IO.BaseStream.Position = OPointATV + 2
-            i2 = CStr(IO.ReadUInt16)
-            i2 = CStr(CDbl(i2) / 8)
+            i2 = CStr(IO.ReadUInt16 / 8)
             PointATV2.Text = i2
 
             IO.BaseStream.Position = OPointBTV
-            f = CStr(IO.ReadUInt16)
-            f = CStr(CDbl(f) / 8)
+            f = CStr(IO.ReadUInt16 / 8)
 
             PointBTV.Text = f
 
             IO.BaseStream.Position = OPointBTV + 2
-            f2 = CStr(IO.ReadUInt16)
-            f2 = CStr(CDbl(f2) / 8)
+            f2 = CStr(IO.ReadUInt16 / 8)
 
             PointBTV2.Text = f2
 
             IO.BaseStream.Position = OPointCTV
-            g = CStr(IO.ReadUInt16)
-            g = CStr(CDbl(g) / 8)
+            g = CStr(IO.ReadUInt16 / 8)
             PointCTV.Text = g
 
             IO.BaseStream.Position = OPointCTV + 2
-            g2 = CStr(IO.ReadUInt16)
-            g2 = CStr(CDbl(g2) / 8)
+            g2 = CStr(IO.ReadUInt16 / 8)
             PointCTV2.Text = g2
 
             IO.BaseStream.Position = OPointDTV
-            h = CStr(IO.ReadUInt16)
-            h = CStr(CDbl(h) / 8)
+            h = CStr(IO.ReadUInt16 / 8)
             PointDTV.Text = h
 
             IO.BaseStream.Position = OPointDTV + 2
-            h2 = CStr(IO.ReadUInt16)
-            h2 = CStr(CDbl(h2) / 8)
+            h2 = CStr(IO.ReadUInt16 / 8)
             PointDTV2.Text = h2
 
 
@@ -231,43 +215,35 @@ Partial Public Class Form1
             ' The L points keep X and Y at separate offsets rather than at offset +2, but are
             ' scaled by 8 like the other corners.
             IO.BaseStream.Position = OXLPointA
-            xla = CStr(IO.ReadUInt16)
-            xla = CStr(CDbl(xla) / 8)
+            xla = CStr(IO.ReadUInt16 / 8)
             XLPointA.Text = xla
 
             IO.BaseStream.Position = OYLPointA
-            yla = CStr(IO.ReadUInt16)
-            yla = CStr(CDbl(yla) / 8)
+            yla = CStr(IO.ReadUInt16 / 8)
             YLPointA.Text = yla
 
             IO.BaseStream.Position = OXLPointB
-            xlb = CStr(IO.ReadUInt16)
-            xlb = CStr(CDbl(xlb) / 8)
+            xlb = CStr(IO.ReadUInt16 / 8)
             XLPointB.Text = xlb
 
             IO.BaseStream.Position = OYLPointB
-            ylb = CStr(IO.ReadUInt16)
-            ylb = CStr(CDbl(ylb) / 8)
+            ylb = CStr(IO.ReadUInt16 / 8)
             YLPointB.Text = ylb
 
             IO.BaseStream.Position = OXLPointC
-            xlc = CStr(IO.ReadUInt16)
-            xlc = CStr(CDbl(xlc) / 8)
+            xlc = CStr(IO.ReadUInt16 / 8)
             XLPointC.Text = xlc
 
             IO.BaseStream.Position = OYLPointC
-            ylc = CStr(IO.ReadUInt16)
-            ylc = CStr(CDbl(ylc) / 8)
+            ylc = CStr(IO.ReadUInt16 / 8)
             YLPointC.Text = ylc
 
             IO.BaseStream.Position = OXLPointD
-            xld = CStr(IO.ReadUInt16)
-            xld = CStr(CDbl(xld) / 8)
+            xld = CStr(IO.ReadUInt16 / 8)
             XLPointD.Text = xld
 
             IO.BaseStream.Position = OYLPointD
-            yld = CStr(IO.ReadUInt16)
-            yld = CStr(CDbl(yld) / 8)
+            yld = CStr(IO.ReadUInt16 / 8)
             YLPointD.Text = yld
 
             'DIMENSIONES
