@@ -21,12 +21,12 @@ Partial Public Class Form1
 #Region "Saved Points"
 
     ''' <summary>
-    ''' Reset copies these into the point boxes in pairs: a into PointA, a2 into PointA2, and so on.
+    ''' Reset copies each into the point box it is named after: savedPointA into PointA, and so on.
     ''' Whatever they hold when Reset is clicked is what the user gets back.
     ''' </summary>
-    Dim a, a2, b, b2, c, c2, d, d2 As String
-    Dim i, i2, f, f2, g, g2, h, h2 As String
-    Dim xla, xlb, xlc, xld, yla, ylb, ylc, yld As String
+    Dim savedPointA, savedPointA2, savedPointB, savedPointB2, savedPointC, savedPointC2, savedPointD, savedPointD2 As String
+    Dim savedPointATV, savedPointATV2, savedPointBTV, savedPointBTV2, savedPointCTV, savedPointCTV2, savedPointDTV, savedPointDTV2 As String
+    Dim savedXLPointA, savedXLPointB, savedXLPointC, savedXLPointD, savedYLPointA, savedYLPointB, savedYLPointC, savedYLPointD As String
 
     ''' <summary>
     ''' The BIN opened by File > Open, which Save writes back into.
@@ -62,15 +62,15 @@ Partial Public Class Form1
     ''' prompt.
     ''' </summary>
     Sub CancelUV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reset.Click
-        PointA.Text = a
-        PointB.Text = b
-        PointC.Text = c
-        PointD.Text = d
+        PointA.Text = savedPointA
+        PointB.Text = savedPointB
+        PointC.Text = savedPointC
+        PointD.Text = savedPointD
 
-        PointA2.Text = a2
-        PointB2.Text = b2
-        PointC2.Text = c2
-        PointD2.Text = d2
+        PointA2.Text = savedPointA2
+        PointB2.Text = savedPointB2
+        PointC2.Text = savedPointC2
+        PointD2.Text = savedPointD2
     End Sub
 
     ''' <summary>

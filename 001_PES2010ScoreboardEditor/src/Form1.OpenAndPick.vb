@@ -27,72 +27,72 @@ Partial Public Class Form1
             IO.BaseStream.Position = OPointA
             ' Corner values are shown as the raw value divided by 8, so raw 1204 shows as 150.5
             ' and the largest raw value shows as 8191.875.
-            a = CStr(IO.ReadUInt16 / 8)
-            PointA.Text = a
+            savedPointA = CStr(IO.ReadUInt16 / 8)
+            PointA.Text = savedPointA
 
             IO.BaseStream.Position = OPointA + 2
-            a2 = CStr(IO.ReadUInt16 / 8)
-            PointA2.Text = a2
+            savedPointA2 = CStr(IO.ReadUInt16 / 8)
+            PointA2.Text = savedPointA2
 
             IO.BaseStream.Position = OPointB
-            b = CStr(IO.ReadUInt16 / 8)
-            PointB.Text = b
+            savedPointB = CStr(IO.ReadUInt16 / 8)
+            PointB.Text = savedPointB
 
             IO.BaseStream.Position = OPointB + 2
-            b2 = CStr(IO.ReadUInt16 / 8)
-            PointB2.Text = b2
+            savedPointB2 = CStr(IO.ReadUInt16 / 8)
+            PointB2.Text = savedPointB2
 
             IO.BaseStream.Position = OPointC
-            c = CStr(IO.ReadUInt16 / 8)
-            PointC.Text = c
+            savedPointC = CStr(IO.ReadUInt16 / 8)
+            PointC.Text = savedPointC
 
             IO.BaseStream.Position = OPointC + 2
-            c2 = CStr(IO.ReadUInt16 / 8)
-            PointC2.Text = c2
+            savedPointC2 = CStr(IO.ReadUInt16 / 8)
+            PointC2.Text = savedPointC2
 
 
             IO.BaseStream.Position = OPointD
-            d = CStr(IO.ReadUInt16 / 8)
-            PointD.Text = d
+            savedPointD = CStr(IO.ReadUInt16 / 8)
+            PointD.Text = savedPointD
 
             IO.BaseStream.Position = OPointD + 2
-            d2 = CStr(IO.ReadUInt16 / 8)
-            PointD2.Text = d2
+            savedPointD2 = CStr(IO.ReadUInt16 / 8)
+            PointD2.Text = savedPointD2
 
             ' The TV points use the same adjacent pair layout and divide by 8.
             IO.BaseStream.Position = OPointATV
-            i = CStr(IO.ReadUInt16 / 8)
-            PointATV.Text = i
+            savedPointATV = CStr(IO.ReadUInt16 / 8)
+            PointATV.Text = savedPointATV
 
             IO.BaseStream.Position = OPointATV + 2
-            i2 = CStr(IO.ReadUInt16 / 8)
-            PointATV2.Text = i2
+            savedPointATV2 = CStr(IO.ReadUInt16 / 8)
+            PointATV2.Text = savedPointATV2
 
             IO.BaseStream.Position = OPointBTV
-            f = CStr(IO.ReadUInt16 / 8)
+            savedPointBTV = CStr(IO.ReadUInt16 / 8)
 
-            PointBTV.Text = f
+            PointBTV.Text = savedPointBTV
 
             IO.BaseStream.Position = OPointBTV + 2
-            f2 = CStr(IO.ReadUInt16 / 8)
+            savedPointBTV2 = CStr(IO.ReadUInt16 / 8)
 
-            PointBTV2.Text = f2
+            PointBTV2.Text = savedPointBTV2
 
             IO.BaseStream.Position = OPointCTV
-            g = CStr(IO.ReadUInt16 / 8)
-            PointCTV.Text = g
+            savedPointCTV = CStr(IO.ReadUInt16 / 8)
+            PointCTV.Text = savedPointCTV
 
             IO.BaseStream.Position = OPointCTV + 2
-            g2 = CStr(IO.ReadUInt16 / 8)
-            PointCTV2.Text = g2
+            savedPointCTV2 = CStr(IO.ReadUInt16 / 8)
+            PointCTV2.Text = savedPointCTV2
 
             IO.BaseStream.Position = OPointDTV
-            h = CStr(IO.ReadUInt16 / 8)
-            PointDTV.Text = h
+            savedPointDTV = CStr(IO.ReadUInt16 / 8)
+            PointDTV.Text = savedPointDTV
 
             IO.BaseStream.Position = OPointDTV + 2
-            h2 = CStr(IO.ReadUInt16 / 8)
-            PointDTV2.Text = h2
+            savedPointDTV2 = CStr(IO.ReadUInt16 / 8)
+            PointDTV2.Text = savedPointDTV2
 
 
             ' Positions are shown as stored, with no division by 8, unlike the corner points
@@ -215,36 +215,36 @@ Partial Public Class Form1
             ' The L points keep X and Y at separate offsets rather than at offset +2, but are
             ' scaled by 8 like the other corners.
             IO.BaseStream.Position = OXLPointA
-            xla = CStr(IO.ReadUInt16 / 8)
-            XLPointA.Text = xla
+            savedXLPointA = CStr(IO.ReadUInt16 / 8)
+            XLPointA.Text = savedXLPointA
 
             IO.BaseStream.Position = OYLPointA
-            yla = CStr(IO.ReadUInt16 / 8)
-            YLPointA.Text = yla
+            savedYLPointA = CStr(IO.ReadUInt16 / 8)
+            YLPointA.Text = savedYLPointA
 
             IO.BaseStream.Position = OXLPointB
-            xlb = CStr(IO.ReadUInt16 / 8)
-            XLPointB.Text = xlb
+            savedXLPointB = CStr(IO.ReadUInt16 / 8)
+            XLPointB.Text = savedXLPointB
 
             IO.BaseStream.Position = OYLPointB
-            ylb = CStr(IO.ReadUInt16 / 8)
-            YLPointB.Text = ylb
+            savedYLPointB = CStr(IO.ReadUInt16 / 8)
+            YLPointB.Text = savedYLPointB
 
             IO.BaseStream.Position = OXLPointC
-            xlc = CStr(IO.ReadUInt16 / 8)
-            XLPointC.Text = xlc
+            savedXLPointC = CStr(IO.ReadUInt16 / 8)
+            XLPointC.Text = savedXLPointC
 
             IO.BaseStream.Position = OYLPointC
-            ylc = CStr(IO.ReadUInt16 / 8)
-            YLPointC.Text = ylc
+            savedYLPointC = CStr(IO.ReadUInt16 / 8)
+            YLPointC.Text = savedYLPointC
 
             IO.BaseStream.Position = OXLPointD
-            xld = CStr(IO.ReadUInt16 / 8)
-            XLPointD.Text = xld
+            savedXLPointD = CStr(IO.ReadUInt16 / 8)
+            XLPointD.Text = savedXLPointD
 
             IO.BaseStream.Position = OYLPointD
-            yld = CStr(IO.ReadUInt16 / 8)
-            YLPointD.Text = yld
+            savedYLPointD = CStr(IO.ReadUInt16 / 8)
+            YLPointD.Text = savedYLPointD
 
             'DIMENSIONES
             IO.BaseStream.Position = OLSizeNT1

@@ -583,14 +583,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        XLPointA.Text = xla
-        XLPointB.Text = xlb
-        XLPointC.Text = xlc
-        XLPointD.Text = xld
-        YLPointA.Text = yla
-        YLPointB.Text = ylb
-        YLPointC.Text = ylc
-        YLPointD.Text = yld
+        XLPointA.Text = savedXLPointA
+        XLPointB.Text = savedXLPointB
+        XLPointC.Text = savedXLPointC
+        XLPointD.Text = savedXLPointD
+        YLPointA.Text = savedYLPointA
+        YLPointB.Text = savedYLPointB
+        YLPointC.Text = savedYLPointC
+        YLPointD.Text = savedYLPointD
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
@@ -636,15 +636,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        PointATV.Text = i
-        PointBTV.Text = f
-        PointCTV.Text = g
-        PointDTV.Text = h
+        PointATV.Text = savedPointATV
+        PointBTV.Text = savedPointBTV
+        PointCTV.Text = savedPointCTV
+        PointDTV.Text = savedPointDTV
 
-        PointATV2.Text = i2
-        PointBTV2.Text = f2
-        PointCTV2.Text = g2
-        PointDTV2.Text = h2
+        PointATV2.Text = savedPointATV2
+        PointBTV2.Text = savedPointBTV2
+        PointCTV2.Text = savedPointCTV2
+        PointDTV2.Text = savedPointDTV2
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
