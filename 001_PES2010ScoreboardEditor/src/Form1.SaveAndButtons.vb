@@ -30,14 +30,14 @@ Partial Public Class Form1
             Dim FPointCY As UShort
             Dim FPointDX As UShort
             Dim FPointDY As UShort
-            Dim FXSizeA As UShort
-            Dim FYSizeA As UShort
-            Dim FXSizeB As UShort
-            Dim FYSizeB As UShort
-            Dim FXSizeC As UShort
-            Dim FYSizeC As UShort
-            Dim FXSizeD As UShort
-            Dim FYSizeD As UShort
+            Dim FPointATVX As UShort
+            Dim FPointATVY As UShort
+            Dim FPointBTVX As UShort
+            Dim FPointBTVY As UShort
+            Dim FPointCTVX As UShort
+            Dim FPointCTVY As UShort
+            Dim FPointDTVX As UShort
+            Dim FPointDTVY As UShort
             Dim FXLA As UShort
             Dim FXLB As UShort
             Dim FXLC As UShort
@@ -162,36 +162,36 @@ Partial Public Class Form1
             savebin.Write(FPointDY)
             PXTVA = CDbl(PointATV.Text) * 8
             savebin.BaseStream.Position = OPointATV
-            FXSizeA = PXTVA
-            savebin.Write(FXSizeA)
+            FPointATVX = PXTVA
+            savebin.Write(FPointATVX)
             PYTVA = CDbl(PointATV2.Text) * 8
             savebin.BaseStream.Position = OPointATV + 2
-            FYSizeA = PYTVA
-            savebin.Write(FYSizeA)
+            FPointATVY = PYTVA
+            savebin.Write(FPointATVY)
             PXTVB = CDbl(PointBTV.Text) * 8
             savebin.BaseStream.Position = OPointBTV
-            FXSizeB = PXTVB
-            savebin.Write(FXSizeB)
+            FPointBTVX = PXTVB
+            savebin.Write(FPointBTVX)
             PYTVB = CDbl(PointBTV2.Text) * 8
             savebin.BaseStream.Position = OPointBTV + 2
-            FYSizeB = PYTVB
-            savebin.Write(FYSizeB)
+            FPointBTVY = PYTVB
+            savebin.Write(FPointBTVY)
             PXTVC = CDbl(PointCTV.Text) * 8
             savebin.BaseStream.Position = OPointCTV
-            FXSizeC = PXTVC
-            savebin.Write(FXSizeC)
+            FPointCTVX = PXTVC
+            savebin.Write(FPointCTVX)
             PYTVC = CDbl(PointCTV2.Text) * 8
             savebin.BaseStream.Position = OPointCTV + 2
-            FYSizeC = PYTVC
-            savebin.Write(FYSizeC)
+            FPointCTVY = PYTVC
+            savebin.Write(FPointCTVY)
             PXTVD = CDbl(PointDTV.Text) * 8
             savebin.BaseStream.Position = OPointDTV
-            FXSizeD = PXTVD
-            savebin.Write(FXSizeD)
+            FPointDTVX = PXTVD
+            savebin.Write(FPointDTVX)
             PYTVD = CDbl(PointDTV2.Text) * 8
             savebin.BaseStream.Position = OPointDTV + 2
-            FYSizeD = PYTVD
-            savebin.Write(FYSizeD)
+            FPointDTVY = PYTVD
+            savebin.Write(FPointDTVY)
 
 
             savebin.BaseStream.Position = OXMain
